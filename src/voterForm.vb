@@ -26,7 +26,7 @@ Public Class voterForm
         ' reads below must stay in that order. The path is relative, so it resolves against the
         ' process's working directory. A file that ends partway through a record makes
         ' Integer.Parse fail on the missing age line.
-        Dim vdl As New System.IO.StreamReader("voter_stream.txt")
+        Using vdl As New System.IO.StreamReader("voter_stream.txt")
         'Create a loop to surf the text file for all of the needed information
         Do While vdl.Peek <> -1 'Filesize 
 
@@ -114,8 +114,8 @@ Public Class voterForm
         precinct3Label.Text = unregFem3Count.ToString() 'Places the unregistered females under 30 in precinct 3 into the Precinct3Label
         precinct4Label.Text = unregFem4Count.ToString() 'Places the unregistered females under 30 in precinct 4 into the Precinct4Label
 
-        'Close the source text file and end the sub
-        vdl.Close()
+        'Close the source text file, even when a read fails, and end the sub
+        End Using
 
     End Sub
 

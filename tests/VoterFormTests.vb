@@ -94,6 +94,8 @@ Public Class VoterFormTests
     <Fact>
     Public Sub ViewFailsOnAFileEndingBeforeTheAgeLine()
         Assert.Throws(Of ArgumentNullException)(Function() View("1", "F"))
+        ' View must still release the file it failed on.
+        File.Open("voter_stream.txt", FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
     End Sub
 
 End Class
