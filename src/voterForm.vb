@@ -26,12 +26,12 @@ Public Class voterForm
         ' reads below must stay in that order. The path is relative, so it resolves against the
         ' process's working directory. A file that ends partway through a record makes
         ' Integer.Parse fail on the missing age line.
-        Using vdl As New System.IO.StreamReader("voter_stream.txt")
+        Using voterReader As New System.IO.StreamReader("voter_stream.txt")
         'Create a loop to surf the text file for all of the needed information
-        Do While vdl.Peek <> -1 'Filesize 
+        Do While voterReader.Peek <> -1 'Filesize 
 
             'Start to read line by line for the precinct information
-            precinct = vdl.ReadLine
+            precinct = voterReader.ReadLine
             'Take the precinct information and begin to count how many are in which precinct
             If precinct = "1" Then
                 pre1Count += 1 'Count for precinct 1
@@ -44,7 +44,7 @@ Public Class voterForm
             End If
 
             'Start to read in line by line for the sex information
-            sex = vdl.ReadLine
+            sex = voterReader.ReadLine
             'Take the sex information and begin to count how many M or F 
             If sex = "M" Then
                 maleCount += 1 'Count for males
@@ -53,10 +53,10 @@ Public Class voterForm
             End If
 
             'Start reading in line by line for the age information
-            age = Integer.Parse(vdl.ReadLine)
+            age = Integer.Parse(voterReader.ReadLine)
 
             'Start to read in line by line for the vote information (Y/N)
-            vote = vdl.ReadLine
+            vote = voterReader.ReadLine
             ' Every record lands in exactly one of regCount or unregCount, so the two always sum
             ' to the number of records read.
             If vote = "Y" Then 'If the vote is a Y then increment the regCount
@@ -66,7 +66,7 @@ Public Class voterForm
             End If
 
             'Start to read in Line by line for the party information
-            party = vdl.ReadLine()
+            party = voterReader.ReadLine()
             'Take the party information and begin to count how many are of which party
             If party = "D" Then
                 demCount += 1 ' Count for Dems
